@@ -270,14 +270,15 @@ Public Class MiraZo
             End If
             ErrorCheck = "15"
             If dsTaxDetails.Tables(0).Rows.Count > 0 Then
-                ' The tax table has four columns, so at most four tax rows are printed and any
-                ' further rows are dropped. VatCount starts at 0, and each row fills one column:
-                ' description, gross and tax in table rows 0 to 2.
-                While VatCount < 4 And VatCount < dsTaxDetails.Tables(0).Rows.Count
-                    RPrint4ISCHPlus.tblTaxDetails.Rows(0).Cells(VatCount).Text = CType(dsTaxDetails.Tables(0).Rows(VatCount).Item("Description"), String)
+                ' The tax table has four columns, and the first holds the captions, so at most
+                ' three tax rows are printed and any further rows are dropped. VatCount starts at
+                ' 0, and each row fills column VatCount + 1: description, gross and tax in table
+                ' rows 0 to 2.
+                While VatCount < 3 And VatCount < dsTaxDetails.Tables(0).Rows.Count
+                    RPrint4ISCHPlus.tblTaxDetails.Rows(0).Cells(VatCount + 1).Text = CType(dsTaxDetails.Tables(0).Rows(VatCount).Item("Description"), String)
                     ' The "FIXED" format always shows two decimals, so 1234.5 prints as "1234.50".
-                    RPrint4ISCHPlus.tblTaxDetails.Rows(1).Cells(VatCount).Text = Format(dsTaxDetails.Tables(0).Rows(VatCount).Item("GrossAmount"), "FIXED")
-                    RPrint4ISCHPlus.tblTaxDetails.Rows(2).Cells(VatCount).Text = Format(dsTaxDetails.Tables(0).Rows(VatCount).Item("TaxAmount"), "FIXED")
+                    RPrint4ISCHPlus.tblTaxDetails.Rows(1).Cells(VatCount + 1).Text = Format(dsTaxDetails.Tables(0).Rows(VatCount).Item("GrossAmount"), "FIXED")
+                    RPrint4ISCHPlus.tblTaxDetails.Rows(2).Cells(VatCount + 1).Text = Format(dsTaxDetails.Tables(0).Rows(VatCount).Item("TaxAmount"), "FIXED")
                     VatCount = VatCount + 1
                 End While
             End If

@@ -23,6 +23,7 @@ Public Class PrintTests
         Assert.Equal({"Item 1", "Item 2", "Item 3"}, Rows.Rows.Cast(Of DataRow)().Select(Function(Row) Row("ProductName")))
         Assert.Equal("780.00", Rows.Rows(0)("GrossWithoutBDiscount"))
         Assert.Equal("Product.GrossWithoutBDiscount", Report.cellAmt.DataBindings.Single().DataMember)
+        Assert.Equal("VAT 0.00%", Report.tblTaxDetails.Rows(0).Cells(1).Text)
         Assert.Equal("1375.00", Report.cellInvVal.Text)
         Assert.Equal("20.00", Report.cellTotDisc.Text)
         Assert.Equal("1422.00", Report.lblTottAmt.Text)
