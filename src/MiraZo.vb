@@ -285,13 +285,13 @@ Public Class MiraZo
 
             ErrorCheck = "16"
             ' These sums run over every product row, and an empty detail table leaves both totals
-            ' at zero. Each value is converted through Double before being added to the Decimal
-            ' total.
+            ' at zero. Each value is read through Val, which takes the XML's decimal point in any
+            ' culture, before being added to the Decimal total.
             For Each drPdtWOBDisc In ds4Products.Tables("Product").Rows
-                RawDiscAmount = RawDiscAmount + CType(drPdtWOBDisc.Item("PdiscountAmt"), Double)
+                RawDiscAmount = RawDiscAmount + Val(drPdtWOBDisc.Item("PdiscountAmt"))
             Next
             For Each drGrossWOBDisc In ds4Products.Tables("Product").Rows
-                TotalGrossWOBDisc = TotalGrossWOBDisc + CType(drGrossWOBDisc.Item("GrossWithoutBDiscount"), Double)
+                TotalGrossWOBDisc = TotalGrossWOBDisc + Val(drGrossWOBDisc.Item("GrossWithoutBDiscount"))
             Next
             ErrorCheck = "17"
 
@@ -311,7 +311,7 @@ Public Class MiraZo
             ' store details to return a row.
             RPrint4ISCHPlus.lblFootStrName.Text = CType("For " & dsStoreDetails.Tables("store").Rows(0).Item("StoreBrandName"), String)
             RPrint4ISCHPlus.lblQty.Text = CType(ds4BillHeader.Tables("billheader").Rows(0).Item("TotalQuantity"), String)
-            RPrint4ISCHPlus.cellVatCst.Text = Format(ds4BillHeader.Tables("billheader").Rows(0).Item("TotalVAT"), "FIXED")
+            RPrint4ISCHPlus.cellVatCst.Text = Format(Val(ds4BillHeader.Tables("billheader").Rows(0).Item("TotalVAT")), "FIXED")
             RPrint4ISCHPlus.cellROD.Text = CType(ds4BillHeader.Tables("billheader").Rows(0).Item("ROD"), String) 'Rounded Off
 
             ErrorCheck = "18"

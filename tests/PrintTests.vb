@@ -86,6 +86,16 @@ Public Class PrintTests
         Assert.Equal("65.00", Report.cellVatCst.Text)
         Assert.Equal("1234.50", Report.lblTottAmt.Text)
         Assert.Equal("One Thousand Two Hundred Thirty Four Rupees and Fifty Paise", Report.lblAmtInWords.Text)
+
+        ' The XML's amounts are read alike where the host's culture writes a decimal comma.
+        Dim Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Report = Print("IS", 6)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+        Assert.Equal({"1300,00", "20,00", "65,00"}, {Report.cellInvVal.Text, Report.cellTotDisc.Text, Report.cellVatCst.Text})
     End Sub
 
     <Fact>
