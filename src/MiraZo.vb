@@ -50,8 +50,6 @@ Public Class MiraZo
         Dim TotalGrossWOBDisc As Decimal = 0.0
         Dim drPdtWOBDisc As DataRow
         Dim drGrossWOBDisc As DataRow
-        Dim ex As Exception
-        Dim ArrErr() As String
         Try
             ErrorCheck = "1"
             Con = Helper.GetConnection
@@ -88,8 +86,7 @@ Public Class MiraZo
 
             Else
 
-                ArrErr = New String() {BillHeader, " - ssp_BillCopyHeader4Print - ", Print_TransactionDate, " - ", Print_TransactionNumber, " - ", Print_StoreCode}
-                Throw New ApplicationException(String.Concat(ArrErr))
+                Throw New ApplicationException(BillHeader & " - ssp_BillCopyHeader4Print - " & Print_TransactionDate & " - " & Print_TransactionNumber & " - " & Print_StoreCode)
 
             End If
             ErrorCheck = "5"
@@ -316,7 +313,7 @@ Public Class MiraZo
 
             ErrorCheck = "18"
             Return RPrint4ISCHPlus
-        Catch ex
+        Catch ex As Exception
             Throw New ApplicationException(ex.Message & " Errorcheck - " & ErrorCheck)
         Finally
             ' The connection is closed on both the success path and the failure path. The returned
